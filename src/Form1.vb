@@ -141,6 +141,7 @@ Public Class Form1
         Dim Settings As PrinterSettings
 
         Reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\TALSAREN\\VcPrintTools", False)
+        If Reg Is Nothing Then Reg = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\TALSAREN\\VcPrintTools")
         Settings = New PrinterSettings
         Monitor = Reg.GetValue("Monitor", "C:\Programme\Gemeinsame Dateien")
         Backup = Reg.GetValue("Backup", "C:\Programme\Gemeinsame Dateien\Backup")
