@@ -18,8 +18,9 @@ fi
 PLOTTER_DIR=${PLOTTER_DIR:-/var/tmp/plotter}
 install -m 0755 stubs/plotter /usr/lib/cups/backend/plotter
 mkdir -p "$PLOTTER_DIR" && chmod 1777 "$PLOTTER_DIR"
-pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
-for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -qx "scheduler is running" && break; sleep 0.2; done
+cups_running() { lpstat -r 2>/dev/null | grep -qx "scheduler is running"; }
+cups_running || /usr/sbin/cupsd
+for _ in $(seq 50); do cups_running && break; sleep 0.2; done
 lpstat -v Plotter >/dev/null 2>&1 || lpadmin -p Plotter -E -v "plotter:$PLOTTER_DIR" -m raw 2>/dev/null
 
 if [ -z "${DISPLAY:-}" ]; then
