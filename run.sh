@@ -21,7 +21,7 @@ mkdir -p "$PLOTTER_DIR" && chmod 1777 "$PLOTTER_DIR"
 cups_running() { lpstat -r 2>/dev/null | grep -qx "scheduler is running"; }
 cups_running || /usr/sbin/cupsd
 for _ in $(seq 50); do cups_running && break; sleep 0.2; done
-lpstat -v Plotter >/dev/null 2>&1 || lpadmin -p Plotter -E -v "plotter:$PLOTTER_DIR" -m raw 2>/dev/null
+lpstat -v Plotter >/dev/null 2>&1 || lpadmin -p Plotter -E -v "plotter:$PLOTTER_DIR" -m raw
 
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 &
