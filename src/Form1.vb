@@ -49,7 +49,7 @@ Public Class Form1
             Dim Reg As Microsoft.Win32.RegistryKey
             Reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\TALSAREN\\VcPrintTools", False)
             ' Values are re-read only when the dialog returns OK.
-            str_Extension = Reg.GetValue("Extension", "*.plt")
+            str_Extension = Reg.GetValue("Extensions", "*.plt")
             str_Viewer = Reg.GetValue("ViewPath", "C:\Programme\TALSAREN\VcView\VcView.exe")
             Reg.Close()
         End If
@@ -58,7 +58,7 @@ Public Class Form1
     Private Sub cmdBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackup.Click
         Dim Reg As Microsoft.Win32.RegistryKey
 
-        Reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("software\\TALSAREN\VcPrintTools", True)
+        Reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\TALSAREN\\VcPrintTools", True)
 
         MonitorFolderBrowser.Description = "Sicherungsverzeichnis"
         MonitorFolderBrowser.SelectedPath = Backup
@@ -197,8 +197,9 @@ Public Class Form1
                 p.Start()
                 p.WaitForExit()
                 p.Close()
-                ' The file is deleted only after the viewer process has exited, so it is not
-                ' removed while the viewer still reads it.
+                ' The file is copied to the backup folder and deleted only after the viewer
+                ' process has exited, so it is not removed while the viewer still reads it.
+                FileCopy(e.FullPath, System.IO.Path.Combine(Backup, e.Name))
                 Kill(e.FullPath)
             End If
         End If

@@ -4,7 +4,7 @@ Public Class Register
 
     Private Sub cmd_Register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Register.Click
         Dim Key As Microsoft.Win32.RegistryKey
-        Key = Registry.CurrentUser.OpenSubKey("software\\TALSAREN\VcPrintTools", True)
+        Key = Registry.CurrentUser.OpenSubKey("Software\\TALSAREN\\VcPrintTools", True)
         ' The four boxes are joined with dashes, and the same string is saved under "Serial" only
         ' if it passes the check. The dialog closes in both cases.
         If Me.CheckRegistered(TextBox1.Text + "-" + TextBox2.Text + "-" + TextBox3.Text + "-" + TextBox4.Text) Then
