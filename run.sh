@@ -33,7 +33,9 @@ case "${1:-}" in
   test)
     dotnet build tests
     # A home of its own keeps the tests away from the user's settings (Mono's registry is in ~/.mono).
-    HOME=$(mktemp -d) dotnet test tests --no-build ;;
+    home=$(mktemp -d)
+    trap 'rm -rf "$home"' EXIT
+    HOME=$home dotnet test tests --no-build ;;
   start)
     dotnet build src
     exec mono src/bin/Debug/net48/VcPrintTools.exe ;;

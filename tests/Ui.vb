@@ -92,8 +92,9 @@ Module Ui
                End Sub
     End Function
 
+    ''' <summary>A new folder in the home that the test run has for its own.</summary>
     Function NewFolder() As String
-        Return System.IO.Directory.CreateDirectory(System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Return System.IO.Directory.CreateDirectory(System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Guid.NewGuid().ToString("N"))).FullName
     End Function
 
     ''' <summary>Types a serial into the Register dialog and sends it; returns what it said.</summary>
