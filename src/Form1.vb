@@ -183,9 +183,9 @@ Public Class Form1
     Private Sub FileSystemWatcher1_Changed(ByVal sender As Object, ByVal e As System.IO.FileSystemEventArgs) Handles FileSystemWatcher1.Changed
         Dim re As System.Text.RegularExpressions.Regex
         Dim m As System.Text.RegularExpressions.Match
-        ' The text after the last dot is matched as a substring of the extension setting, so with
-        ' "*.plt" the extension "plt" matches, and so do shorter pieces such as "pl" or "t".
-        re = New System.Text.RegularExpressions.Regex(System.Text.RegularExpressions.Regex.Escape(e.FullPath.Substring(e.FullPath.LastIndexOf(".") + 1)))
+        ' The text after the last dot must be a whole entry of the extension setting, so with
+        ' "*.plt;*.dxf" the extensions "plt" and "dxf" match, and shorter pieces such as "pl" or "t" do not.
+        re = New System.Text.RegularExpressions.Regex("(^|;)\*\." + System.Text.RegularExpressions.Regex.Escape(e.FullPath.Substring(e.FullPath.LastIndexOf(".") + 1)) + "(;|$)")
         m = re.Match(str_Extension)
         If m.Success = True Then
             Dim p As New System.Diagnostics.Process
