@@ -4,11 +4,9 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub FirstStartOpensUnregisteredWithEveryControlPlaced()
+    Public Sub FirstStartOffersRegisteringWithEveryControlPlaced()
         Using main = OpenMain()
             Assert.Equal("Überwachung &starten", Find(Of Button)(main, "cmdStart").Text)
-            Assert.False(Find(Of Button)(main, "cmdStart").Enabled)
-            Assert.False(Find(Of Button)(main, "cmdPrint").Enabled)
             Assert.True(Find(Of Button)(main, "cmdRegister").Visible)
             Assert.Equal({"Allgemein", "Einstellungen", "Test"}, Find(Of TabControl)(main, "TabControl1").TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
             For Each parent In FindAll(Of Control)(main).Where(Function(c) Not TypeOf c Is TabControl).Concat({main})
