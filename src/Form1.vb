@@ -184,7 +184,7 @@ Public Class Form1
         Dim re As System.Text.RegularExpressions.Regex
         Dim m As System.Text.RegularExpressions.Match
         ' The text after the last dot must be a whole entry of the extension setting, so with
-        ' "*.plt;*.dxf" the extensions "plt" and "dxf" match, and shorter pieces such as "pl" or "t" do not.
+        ' "*.plt;*.dxf" the extensions "plt" and "dxf" match, and pieces such as "pl" or "t" do not.
         re = New System.Text.RegularExpressions.Regex("(^|;)\*\." + System.Text.RegularExpressions.Regex.Escape(e.FullPath.Substring(e.FullPath.LastIndexOf(".") + 1)) + "(;|$)")
         m = re.Match(str_Extension)
         If m.Success = True Then
