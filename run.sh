@@ -4,9 +4,10 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 
-# Debian's packages: Mono runs the net48 build; CUPS and gcc serve the spooler stand-in.
+# Debian's packages: Mono runs the net48 build; CUPS and gcc serve the spooler stand-in;
+# xdpyinfo (x11-utils) tells when Xvfb answers.
 missing=()
-for package in mono-complete xvfb cups libcups2-dev gcc; do
+for package in mono-complete xvfb x11-utils cups libcups2-dev gcc; do
   dpkg -s "$package" >/dev/null 2>&1 || missing+=("$package")
 done
 if [ ${#missing[@]} -gt 0 ]; then
@@ -26,7 +27,7 @@ lpstat -v Plotter >/dev/null 2>&1 || lpadmin -p Plotter -E -v "plotter:$PLOTTER_
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 &
   export DISPLAY=:99
-  sleep 1
+  for _ in $(seq 50); do xdpyinfo >/dev/null 2>&1 && break; sleep 0.2; done
 fi
 
 case "${1:-}" in
