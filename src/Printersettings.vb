@@ -74,20 +74,25 @@ Public Class PrinterSettings
         Dim retval As Long
         Dim ptrPrinterInfo As IntPtr
         Dim PrinterInfo As PRINTER_INFO_2
-        ' Open the printer.
+        ' Open the printer; one that does not open has no port to read.
         retval = OpenPrinter(PrinterName, hPrinter, 0)
-        ' Get the required size of the buffer.
-        retval = GetPrinter(hPrinter, 2, Nothing, 0, pcbNeeded)
-        ' Allocate the buffer.
-        ptrPrinterInfo = Marshal.AllocHGlobal(CInt(pcbNeeded))
-        ' Get the printer information.
-        retval = GetPrinter(hPrinter, 2, ptrPrinterInfo, pcbNeeded, pcbNeeded)
-        ' PtrToStructure copies the string fields into managed strings, so PrinterInfo stays
-        ' usable after the buffer is freed below.
-        PrinterInfo = CType(Marshal.PtrToStructure(CType(ptrPrinterInfo, System.IntPtr), GetType(PRINTER_INFO_2)), PRINTER_INFO_2)
-        Marshal.FreeHGlobal(ptrPrinterInfo)
-        ' The handle from OpenPrinter is released only after both GetPrinter calls have used it.
-        ClosePrinter(hPrinter)
+        If retval = 0 Then Throw New System.ComponentModel.Win32Exception()
+        Try
+            ' Get the required size of the buffer.
+            retval = GetPrinter(hPrinter, 2, Nothing, 0, pcbNeeded)
+            ' Allocate the buffer.
+            ptrPrinterInfo = Marshal.AllocHGlobal(CInt(pcbNeeded))
+            ' Get the printer information; when that fails, the buffer holds no structure to read.
+            retval = GetPrinter(hPrinter, 2, ptrPrinterInfo, pcbNeeded, pcbNeeded)
+            If retval = 0 Then Throw New System.ComponentModel.Win32Exception()
+            ' PtrToStructure copies the string fields into managed strings, so PrinterInfo stays
+            ' usable after the buffer is freed below.
+            PrinterInfo = CType(Marshal.PtrToStructure(CType(ptrPrinterInfo, System.IntPtr), GetType(PRINTER_INFO_2)), PRINTER_INFO_2)
+        Finally
+            Marshal.FreeHGlobal(ptrPrinterInfo)
+            ' The handle from OpenPrinter is released only after both GetPrinter calls have used it.
+            ClosePrinter(hPrinter)
+        End Try
         Return PrinterInfo.pPortName
     End Function
 

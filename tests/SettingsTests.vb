@@ -7,7 +7,7 @@ Public Class SettingsTests
     Public Sub ChosenFoldersAreThereOnTheNextStart()
         Dim watched = NewFolder(), backup = NewFolder()
         Using main = OpenMain()
-            ' The settings dialog leaves the key open, as a session before the choice may do.
+            ' The settings dialog opens the key too, as a session before the choice may do.
             Answering(Sub() Click(main, "&Einstellungen"), Sub(dialog) Click(dialog, "&Abbrechen"))
             Answering(Sub() Click(main, "&Sicherungsverzeichnis"), ChooseFolder(backup))
             Answering(Sub() Click(main, "Überwachtes &Verzeichnis"), ChooseFolder(watched))

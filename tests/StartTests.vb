@@ -8,6 +8,7 @@ Public Class StartTests
         Using main = OpenMain()
             Assert.Equal("Überwachung &starten", Find(Of Button)(main, "cmdStart").Text)
             Assert.True(Find(Of Button)(main, "cmdRegister").Visible)
+            Assert.StartsWith("plotter:/", Kept(main, "str_Port"))
             Assert.Equal({"Allgemein", "Einstellungen", "Test"}, Find(Of TabControl)(main, "TabControl1").TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
             For Each parent In FindAll(Of Control)(main).Where(Function(c) Not TypeOf c Is TabControl).Concat({main})
                 Dim children = parent.Controls.Cast(Of Control).ToList()
@@ -30,17 +31,13 @@ Public Class StartTests
     <Fact>
     Public Sub GetPortGivesTheQueuesDevice()
         Assert.StartsWith("plotter:/", New PrinterSettings().GetPort("Plotter"))
-        Assert.Null(New PrinterSettings().GetPort("Kein Drucker"))
+        Assert.Throws(Of System.ComponentModel.Win32Exception)(Function() New PrinterSettings().GetPort("Kein Drucker"))
     End Sub
 
     <Fact>
     Public Sub ChoosingThePrinterStoresIt()
         Using main = OpenMain()
-            Answering(Sub() Click(main, "Dr&ucker wählen"),
-                      Sub(dialog)
-                          FindAll(Of ComboBox)(dialog).Single().SelectedItem = "Plotter"
-                          Click(dialog, "OK")
-                      End Sub)
+            Answering(Sub() Click(main, "Dr&ucker wählen"), AddressOf ChoosePlotter)
             Assert.Equal("Plotter", Setting("Printer"))
         End Using
     End Sub

@@ -35,6 +35,8 @@ Module Ui
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
+                                   ' A dialog shown again may be the same window as before.
+                                   seen.RemoveWhere(Function(f) Not f.Visible)
                                    Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f))
                                    If window Is Nothing Then Return
                                    seen.Add(window)
@@ -55,12 +57,23 @@ Module Ui
         Return said
     End Function
 
-    ''' <summary>Opens Form1 as the program does; unregistered, it first asks to register.</summary>
+    ''' <summary>
+    ''' Opens Form1 as the program does. With no printer stored it asks for one until one is
+    ''' chosen (here Plotter, after one Cancel); unregistered, it then asks to register.
+    ''' </summary>
     Function OpenMain() As Form1
         Dim main As New Form1
-        Assert.Equal({"Sie müssen die Anwendung zuerst registrieren!"}, Answering(AddressOf main.Show))
+        Dim message = "Sie müssen zuerst einen Drucker auswählen!"
+        Assert.Equal({message, "Print", message, "Print", "Sie müssen die Anwendung zuerst registrieren!"},
+                     Answering(AddressOf main.Show, Sub(box) box.Close(), Sub(dialog) Click(dialog, "Cancel"), Sub(box) box.Close(), AddressOf ChoosePlotter))
         Return main
     End Function
+
+    ''' <summary>An answer for the print dialog: chooses the printer Plotter, OK.</summary>
+    Sub ChoosePlotter(ByVal dialog As Form)
+        FindAll(Of ComboBox)(dialog).Single().SelectedItem = "Plotter"
+        Click(dialog, "OK")
+    End Sub
 
     Function FindAll(Of T As Control)(ByVal parent As Control) As IEnumerable(Of T)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) If(TypeOf c Is T, {CType(c, T)}, {}).Concat(FindAll(Of T)(c)))
