@@ -28,9 +28,11 @@ Public Class EditINI
         ' Clears the designer's preset "*.plt" entry so it does not appear twice beside the stored
         ' list.
         lstExtensions.Items.Clear()
+        ' An empty setting splits into one empty piece, which is no file type.
         For Each s In ai
-            lstExtensions.Items.Add(s)
+            If Not s = "" Then lstExtensions.Items.Add(s)
         Next
+        oRegistryKey.Close()
 
     End Sub
 
