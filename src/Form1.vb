@@ -178,7 +178,7 @@ Public Class Form1
 
     ''' <summary>
     ''' The watcher reports size changes only and runs on the UI thread through SynchronizingObject,
-    ''' so the form is blocked while the viewer prints.
+    ''' so the form is blocked while it waits for a file's writer and while the viewer prints.
     ''' </summary>
     Private Sub FileSystemWatcher1_Changed(ByVal sender As Object, ByVal e As System.IO.FileSystemEventArgs) Handles FileSystemWatcher1.Changed
         Dim re As System.Text.RegularExpressions.Regex
@@ -194,6 +194,16 @@ Public Class Form1
             ' A file can raise several events, and later ones may arrive after it has been
             ' deleted; this check skips those.
             If System.IO.File.Exists(e.FullPath) Then
+                ' A file that is still being written is held by its writer and cannot be opened
+                ' alone; it is printed only once the writer has let it go.
+                Do
+                    Try
+                        System.IO.File.Open(e.FullPath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.None).Close()
+                        Exit Do
+                    Catch ex As System.IO.IOException
+                        System.Threading.Thread.Sleep(500)
+                    End Try
+                Loop While System.IO.File.Exists(e.FullPath)
                 p.Start()
                 p.WaitForExit()
                 p.Close()
