@@ -59,10 +59,6 @@ Public Class PrinterSettings
     End Structure
 #End Region
 
-    Public Sub New()
-        MyBase.New()
-    End Sub
-
 #Region "Export Functions"
     ''' <summary>
     ''' Opens the printer by name, reads its level 2 information and returns only the port name.
@@ -87,7 +83,7 @@ Public Class PrinterSettings
             If retval = 0 Then Throw New System.ComponentModel.Win32Exception()
             ' PtrToStructure copies the string fields into managed strings, so PrinterInfo stays
             ' usable after the buffer is freed below.
-            PrinterInfo = CType(Marshal.PtrToStructure(CType(ptrPrinterInfo, System.IntPtr), GetType(PRINTER_INFO_2)), PRINTER_INFO_2)
+            PrinterInfo = CType(Marshal.PtrToStructure(ptrPrinterInfo, GetType(PRINTER_INFO_2)), PRINTER_INFO_2)
         Finally
             Marshal.FreeHGlobal(ptrPrinterInfo)
             ' The handle from OpenPrinter is released only after both GetPrinter calls have used it.
