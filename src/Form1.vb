@@ -21,19 +21,16 @@ Public Class Form1
 
     End Sub
 
-    ' Einstellungsdialog öffnen
+    ' Überwachtes Verzeichnis wählen
     Private Sub cmdMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMonitor.Click
         Dim Reg As Microsoft.Win32.RegistryKey
-        Dim reg_result As System.Windows.Forms.DialogResult
 
         Reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\\TALSAREN\\VcPrintTools", True)
 
         MonitorFolderBrowser.Description = "Überwachtes Verzeichnis"
         MonitorFolderBrowser.SelectedPath = Monitor
 
-        reg_result = MonitorFolderBrowser.ShowDialog()
-
-        Select Case reg_result <> System.Windows.Forms.DialogResult.None
+        Select Case MonitorFolderBrowser.ShowDialog() <> System.Windows.Forms.DialogResult.None
             Case True
                 Monitor = MonitorFolderBrowser.SelectedPath
                 Reg.SetValue("Monitor", Monitor)
