@@ -16,7 +16,7 @@ Public Class EditINI
     Private Sub EditINI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim s As String
-        Dim ai() As String
+        Dim Extensions() As String
 
         Dim oRegistryKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\TALSAREN\\VcPrintTools", False)
         ' The key is created when missing so GetValue has a key to read, and its defaults then
@@ -24,12 +24,12 @@ Public Class EditINI
         If oRegistryKey Is Nothing Then oRegistryKey = Registry.CurrentUser.CreateSubKey("Software\\TALSAREN\\VcPrintTools")
 
         txtViewPath.Text = CType(oRegistryKey.GetValue("ViewPath", "C:\Programme\TALSAREN\VcView\VcView.exe"), String)
-        ai = Split(CType(oRegistryKey.GetValue("Extensions", "*.plt"), String), ";")
+        Extensions = Split(CType(oRegistryKey.GetValue("Extensions", "*.plt"), String), ";")
         ' Clears the designer's preset "*.plt" entry so it does not appear twice beside the stored
         ' list.
         lstExtensions.Items.Clear()
         ' An empty setting splits into one empty piece, which is no file type.
-        For Each s In ai
+        For Each s In Extensions
             If Not s = "" Then lstExtensions.Items.Add(s)
         Next
         oRegistryKey.Close()
